@@ -247,6 +247,19 @@ Namespace My
                 Me("regkey") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"<ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://w"& _ 
+            "ww.w3.org/2001/XMLSchema"" />")>  _
+        Public Property topScores() As Global.System.Collections.Specialized.StringCollection
+            Get
+                Return CType(Me("topScores"),Global.System.Collections.Specialized.StringCollection)
+            End Get
+            Set
+                Me("topScores") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -1,0 +1,135 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class modeFlash
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.labelProblem = New System.Windows.Forms.Label()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.labelFeedback = New System.Windows.Forms.Label()
+        Me.tbAnswer = New System.Windows.Forms.TextBox()
+        Me.buttonCheck = New System.Windows.Forms.Button()
+        Me.labelCounts = New System.Windows.Forms.Label()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BackColor = System.Drawing.Color.White
+        Me.PictureBox1.Location = New System.Drawing.Point(60, 20)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(300, 150)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 0
+        Me.PictureBox1.TabStop = False
+        '
+        'labelProblem
+        '
+        Me.labelProblem.AutoSize = True
+        Me.labelProblem.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.labelProblem.Location = New System.Drawing.Point(30, 55)
+        Me.labelProblem.Name = "labelProblem"
+        Me.labelProblem.Size = New System.Drawing.Size(0, 37)
+        Me.labelProblem.TabIndex = 1
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.BackColor = System.Drawing.Color.Transparent
+        Me.PictureBox2.Location = New System.Drawing.Point(10, 100)
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(40, 40)
+        Me.PictureBox2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox2.TabIndex = 2
+        Me.PictureBox2.TabStop = False
+        '
+        'labelFeedback
+        '
+        Me.labelFeedback.AutoSize = True
+        Me.labelFeedback.BackColor = System.Drawing.Color.Transparent
+        Me.labelFeedback.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.labelFeedback.Location = New System.Drawing.Point(57, 180)
+        Me.labelFeedback.Name = "labelFeedback"
+        Me.labelFeedback.Size = New System.Drawing.Size(0, 20)
+        Me.labelFeedback.TabIndex = 3
+        '
+        'tbAnswer
+        '
+        Me.tbAnswer.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tbAnswer.Location = New System.Drawing.Point(60, 212)
+        Me.tbAnswer.Name = "tbAnswer"
+        Me.tbAnswer.Size = New System.Drawing.Size(150, 26)
+        Me.tbAnswer.TabIndex = 4
+        '
+        'buttonCheck
+        '
+        Me.buttonCheck.Location = New System.Drawing.Point(220, 213)
+        Me.buttonCheck.Name = "buttonCheck"
+        Me.buttonCheck.Size = New System.Drawing.Size(75, 25)
+        Me.buttonCheck.TabIndex = 5
+        Me.buttonCheck.Text = "Check"
+        Me.buttonCheck.UseVisualStyleBackColor = True
+        '
+        'labelCounts
+        '
+        Me.labelCounts.AutoSize = True
+        Me.labelCounts.BackColor = System.Drawing.Color.Transparent
+        Me.labelCounts.Location = New System.Drawing.Point(57, 255)
+        Me.labelCounts.Name = "labelCounts"
+        Me.labelCounts.Size = New System.Drawing.Size(0, 13)
+        Me.labelCounts.TabIndex = 6
+        '
+        'modeFlash
+        '
+        Me.AcceptButton = Me.buttonCheck
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(420, 290)
+        Me.Controls.Add(Me.labelCounts)
+        Me.Controls.Add(Me.buttonCheck)
+        Me.Controls.Add(Me.tbAnswer)
+        Me.Controls.Add(Me.labelFeedback)
+        Me.Controls.Add(Me.PictureBox2)
+        Me.Controls.Add(Me.labelProblem)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "modeFlash"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Practice with Flash Cards"
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents labelProblem As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents labelFeedback As System.Windows.Forms.Label
+    Friend WithEvents tbAnswer As System.Windows.Forms.TextBox
+    Friend WithEvents buttonCheck As System.Windows.Forms.Button
+    Friend WithEvents labelCounts As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+End Class
