@@ -375,21 +375,33 @@ Public Class startupForm
     Private Sub WebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebsiteToolStripMenuItem.Click
         Dim target As String = "http://www.numberdrills.example"
         ' Process.Start with a URL hands it to the shell, which opens it in the default browser.
-        System.Diagnostics.Process.Start(target)
+        openTarget(target)
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         Dim target As String = "http://www.numberdrills.example"
-        System.Diagnostics.Process.Start(target)
+        openTarget(target)
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         Dim target As String = "http://www.numberdrills.example/download.html"
-        System.Diagnostics.Process.Start(target)
+        openTarget(target)
+    End Sub
+
+    ''' <summary>
+    ''' Where Process.Start cannot hand the address to a browser (Mono throws Win32Exception for a
+    ''' URL), xdg-open is asked to open it.
+    ''' </summary>
+    Private Sub openTarget(ByVal target As String)
+        Try
+            System.Diagnostics.Process.Start(target)
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("xdg-open", target)
+        End Try
     End Sub
 
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
         Dim target As String = "http://www.numberdrills.example/download.html"
-        System.Diagnostics.Process.Start(target)
+        openTarget(target)
     End Sub
 End Class

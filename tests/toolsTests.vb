@@ -72,4 +72,18 @@ Public Class toolsTests
                         Assert.Equal("", New Basic_Math.My.MySettings().regkey)
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub theWebsiteMenuItemHandsItsAddressToXdgOpen()
+        Dim log = IO.Path.GetTempFileName()
+        Dim stubs = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", log)
+        Environment.SetEnvironmentVariable("PATH", stubs & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        onNewThread(Sub() signIn("Ann").WebsiteToolStripMenuItem.PerformClick())
+        Dim deadline = Now.AddSeconds(10)
+        Do While IO.File.ReadAllText(log) = "" And Now < deadline
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.Equal("http://www.numberdrills.example", IO.File.ReadAllText(log).Trim())
+    End Sub
 End Class
