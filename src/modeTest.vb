@@ -55,15 +55,7 @@ Public Class modeTest
         showNewProblem(labelProblem, PictureBox1)
     End Sub
 
-    ''' <summary>
-    ''' The form is hidden, not closed, so what startupTheme() and upDateTimers() set on it stays.
-    ''' </summary>
     Private Sub modeTest_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If e.CloseReason = CloseReason.UserClosing Then
-            e.Cancel = True
-            Timer1.Enabled = False
-            Me.Visible = False
-            startupForm.Visible = True
-        End If
+        hideModeForm(Me, Timer1, e)
     End Sub
 End Class

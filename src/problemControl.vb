@@ -67,4 +67,17 @@ Module problemControl
         myLabel.Text = myProblem.num1 & " " & myProblem.sign & " " & myProblem.num2 & " = ?"
         setPictureBox1Image(myPictureBox)
     End Sub
+
+    ''' <summary>
+    ''' The mode forms are hidden, not closed, so that what startupTheme() and upDateTimers() set on
+    ''' them stays. Their timer stops and startupForm comes back.
+    ''' </summary>
+    Public Sub hideModeForm(ByVal myForm As Form, ByVal myTimer As Timer, ByVal e As FormClosingEventArgs)
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            myTimer.Enabled = False
+            myForm.Visible = False
+            startupForm.Visible = True
+        End If
+    End Sub
 End Module
