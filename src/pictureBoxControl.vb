@@ -13,25 +13,25 @@ Module pictureBoxControl
         ' And evaluates both sides. A missing file for theme 1 or 2 falls through to Else and
         ' clears all backgrounds.
         If My.Settings.startupTheme = 1 And IO.File.Exists("user1.bmp") Then
-            Dim openfile As New System.IO.FileStream("user1.bmp", IO.FileMode.Open, IO.FileAccess.Read)
-            modeFlash.BackgroundImage = Image.FromStream(openfile)
-            modeGame.BackgroundImage = Image.FromStream(openfile)
-            modeTest.BackgroundImage = Image.FromStream(openfile)
-            openfile.Close()
+            Using openfile As New System.IO.FileStream("user1.bmp", IO.FileMode.Open, IO.FileAccess.Read)
+                modeFlash.BackgroundImage = New Bitmap(Image.FromStream(openfile))
+                modeGame.BackgroundImage = modeFlash.BackgroundImage
+                modeTest.BackgroundImage = modeFlash.BackgroundImage
+            End Using
 
         ElseIf My.Settings.startupTheme = 2 And IO.File.Exists("user2.bmp") Then
-            Dim openfile As New System.IO.FileStream("user2.bmp", IO.FileMode.Open, IO.FileAccess.Read)
-            modeFlash.BackgroundImage = Image.FromStream(openfile)
-            modeGame.BackgroundImage = Image.FromStream(openfile)
-            modeTest.BackgroundImage = Image.FromStream(openfile)
-            openfile.Close()
+            Using openfile As New System.IO.FileStream("user2.bmp", IO.FileMode.Open, IO.FileAccess.Read)
+                modeFlash.BackgroundImage = New Bitmap(Image.FromStream(openfile))
+                modeGame.BackgroundImage = modeFlash.BackgroundImage
+                modeTest.BackgroundImage = modeFlash.BackgroundImage
+            End Using
 
         ElseIf My.Settings.startupTheme = 3 And IO.File.Exists("user3.bmp") Then
-            Dim openfile As New System.IO.FileStream("user3.bmp", IO.FileMode.Open, IO.FileAccess.Read)
-            modeFlash.BackgroundImage = Image.FromStream(openfile)
-            modeGame.BackgroundImage = Image.FromStream(openfile)
-            modeTest.BackgroundImage = Image.FromStream(openfile)
-            openfile.Close()
+            Using openfile As New System.IO.FileStream("user3.bmp", IO.FileMode.Open, IO.FileAccess.Read)
+                modeFlash.BackgroundImage = New Bitmap(Image.FromStream(openfile))
+                modeGame.BackgroundImage = modeFlash.BackgroundImage
+                modeTest.BackgroundImage = modeFlash.BackgroundImage
+            End Using
         ElseIf My.Settings.startupTheme = 3 And Not IO.File.Exists("user3.bmp") Then
             myThemes.pb3.Image = My.Resources.user3
             Dim bitmap As New Bitmap(myThemes.pb3.Image)
