@@ -4,7 +4,7 @@ Public Class modeFlash
     Private numWrong As Integer = 0
 
     Private Sub modeFlash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        setTranparency(labelProblem, PictureBox1)
+        setTransparency(labelProblem, PictureBox1)
     End Sub
 
     Public Sub resetTestForm()

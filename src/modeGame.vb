@@ -5,7 +5,7 @@ Public Class modeGame
     Private bestScore As Integer = 0
 
     Private Sub modeGame_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        setTranparency(labelProblem, PictureBox1)
+        setTransparency(labelProblem, PictureBox1)
     End Sub
 
     ''' <summary>

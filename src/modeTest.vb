@@ -3,7 +3,7 @@ Public Class modeTest
     Private numCorrect As Integer = 0
 
     Private Sub modeTest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        setTranparency(labelProblem, PictureBox1)
+        setTransparency(labelProblem, PictureBox1)
     End Sub
 
     ''' <summary>

@@ -4,7 +4,7 @@ Module pictureBoxControl
     ''' A transparent control paints its parent's background, so reparenting it onto the picture box
     ''' lets the image show through.
     ''' </summary>
-    Public Sub setTranparency(ByVal myControl As Control, ByVal myPictureBox As Control)
+    Public Sub setTransparency(ByVal myControl As Control, ByVal myPictureBox As Control)
         myControl.BackColor = Color.Transparent
         myControl.Parent = myPictureBox
     End Sub
