@@ -47,10 +47,10 @@ Module pictureBoxControl
         End If
     End Sub
 
-    Public Sub setPictureBox2Image(ByVal myPictureBox As PictureBox, ByVal isParentBox As PictureBox)
+    Public Sub setPictureBox2Image(ByVal myPictureBox As PictureBox, ByVal parentBox As PictureBox)
         If My.Settings.enableGifs = False Then
             myPictureBox.Image = Nothing
-            myPictureBox.Parent = isParentBox
+            myPictureBox.Parent = parentBox
             Return
         End If
 
@@ -72,7 +72,7 @@ Module pictureBoxControl
 
         ' Both paths reparent, so transparency against the parent box holds whether or not gifs
         ' are enabled.
-        myPictureBox.Parent = isParentBox
+        myPictureBox.Parent = parentBox
     End Sub
 
     Public Sub setPictureBox1Image(ByVal myPictureBox As PictureBox)
