@@ -373,19 +373,16 @@ Public Class startupForm
     End Sub
 
     Private Sub WebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebsiteToolStripMenuItem.Click
-        Dim target As String = "http://www.numberdrills.example"
         ' Process.Start with a URL hands it to the shell, which opens it in the default browser.
-        openTarget(target)
+        openTarget("http://www.numberdrills.example")
     End Sub
 
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
-        Dim target As String = "http://www.numberdrills.example"
-        openTarget(target)
+        openTarget("http://www.numberdrills.example")
     End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
-        Dim target As String = "http://www.numberdrills.example/download.html"
-        openTarget(target)
+        openTarget("http://www.numberdrills.example/download.html")
     End Sub
 
     ''' <summary>
@@ -401,7 +398,6 @@ Public Class startupForm
     End Sub
 
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
-        Dim target As String = "http://www.numberdrills.example/download.html"
-        openTarget(target)
+        openTarget("http://www.numberdrills.example/download.html")
     End Sub
 End Class
